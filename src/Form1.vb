@@ -42,9 +42,9 @@ Public Class Form1
     ''' </summary>
     Private Function RemoverAcentos(texto As String) As String
         ' Each character maps to the one at the same index in caracSemAcento. Both strings must
-        ' stay the same length (55).
-        Dim caracComAcento As Char() = "àáâãäåèéêëìíîïðñòóôõöøùúûüýÿÀÁÂÃÄÅÈÉÊËÌÍÎÏÐÑÒÓÔÕÖØÙÚÛÜÝ".ToCharArray()
-        Dim caracSemAcento As Char() = "aaaaaaeeeeiiiidnoooooouuuuyyAAAAAAEEEEIIIIDNOOOOOOUUUUY".ToCharArray()
+        ' stay the same length (57).
+        Dim caracComAcento As Char() = "àáâãäåèéêëìíîïðñòóôõöøùúûüýÿÀÁÂÃÄÅÈÉÊËÌÍÎÏÐÑÒÓÔÕÖØÙÚÛÜÝçÇ".ToCharArray()
+        Dim caracSemAcento As Char() = "aaaaaaeeeeiiiidnoooooouuuuyyAAAAAAEEEEIIIIDNOOOOOOUUUUYcC".ToCharArray()
 
         For i = 0 To caracComAcento.Length - 1
             texto = texto.Replace(caracComAcento(i), caracSemAcento(i))
