@@ -40,14 +40,16 @@ Public Class Form1Testes
             Invoke(form.ChkIncluirSubPastas, {EventArgs.Empty})
     End Sub
 
+    Private Function Nomes(caminhos As IEnumerable(Of String)) As String()
+        Return caminhos.Select(Function(f) Path.GetFileName(f)).OrderBy(Function(nome) nome, StringComparer.Ordinal).ToArray()
+    End Function
+
     Private Function Listados() As String()
-        Return form.filesListBox.Items.Cast(Of ListViewItem)().
-            Select(Function(item) Path.GetFileName(item.Text)).OrderBy(Function(nome) nome, StringComparer.Ordinal).ToArray()
+        Return Nomes(form.filesListBox.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text))
     End Function
 
     Private Function NoDisco() As String()
-        Return Directory.GetFiles(pasta).Select(Function(f) Path.GetFileName(f)).
-            OrderBy(Function(nome) nome, StringComparer.Ordinal).ToArray()
+        Return Nomes(Directory.GetFiles(pasta))
     End Function
 
     <Fact>
