@@ -127,7 +127,7 @@ Public Class Form1
                     If Not (filename = nmFileOrigem) Then
                         nmFileOrigem &= extensao
                         ' An exception stops the loop. Files already moved stay renamed, and the
-                        ' list is not refreshed.
+                        ' Catch refreshes the list.
                         IO.File.Move(filesListBox.Items(nmArquivos).Text,
                            filePath & "\" & nmFileOrigem)
                     End If
@@ -143,6 +143,8 @@ Public Class Form1
                 MessageBox.Show("Erro, verifique os caracteres digitados!" & vbNewLine &
                                 "Caracteres não permitidos em nomes de arquivos \ / : * ? " & """" & " < > |", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 MessageBox.Show(ex.Message)
+                '[atualizar a lista de arquivos]
+                ListFiles(FolderBrowserDialog1.SelectedPath)
             End Try
 
         Else
