@@ -3,7 +3,7 @@ Public Class Form1
     Private Sub ListFiles(folderPath As String)
         Try
             filesListBox.Items.Clear()
-            Dim modo As String = FileIO.SearchOption.SearchTopLevelOnly
+            Dim modo As FileIO.SearchOption = FileIO.SearchOption.SearchTopLevelOnly
             If ChkIncluirSubPastas.Checked = True Then
                 modo = FileIO.SearchOption.SearchAllSubDirectories
             End If
